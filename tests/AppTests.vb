@@ -4,7 +4,6 @@ Public Class AppTests
     Public Sub StartsForm1AndSavesSettingsOnceOnShutdown()
         Dim saves As Integer = 0
         AddHandler Global.My.Settings.SettingsSaving, Sub(sender, e) saves += 1
-        Dim again = Global.My.Settings
         Dim opened As Form = Nothing
         Dim closeIt As EventHandler = Sub(sender, e)
                                           If opened Is Nothing AndAlso Application.OpenForms.Count > 0 Then
